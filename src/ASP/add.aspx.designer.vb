@@ -564,6 +564,7 @@ Partial Public Class passwords_templates_add_aspx
 
     Protected Overrides Sub FrameworkInitialize()
         MyBase.FrameworkInitialize()
+        AppRelativeVirtualPath = "~/passwords/templates/add.aspx"
         __BuildControlTree(Me)
     End Sub
 
