@@ -32,7 +32,8 @@ Public Class AddTemplatePageTest
                     Assert.Equal(HttpStatusCode.OK, http.GetAsync(New Uri(pageUri, image.Groups(2).Value)).Result.StatusCode)
                 Next
             Finally
-                site.Kill(True)
+                Process.Start("kill", site.Id.ToString()).WaitForExit()
+                If Not site.WaitForExit(30000) Then site.Kill(True)
             End Try
         End Using
     End Sub
